@@ -16,12 +16,25 @@ Partial Public Class Focuser
     ''' draws 90 degrees. Zero makes the Single division give infinity rather than throwing.
     ''' </summary>
     Private Scaling2 As Single
+    ' Rotator limits in steps, as FindLimits computes them
+    Private BotLimit As Single
+    Private TopLimit As Single
+
+    ' Controller state read over the serial port
+    Private NoValidFocusers As Boolean
+    Private SerialRxString As String
+    Private IsFull As Boolean
+    Private Speed As Integer
+    Private TemperatureRaw As Int16
+    Private Temperature As Single
+    Private IsMoving As Boolean
+    Private IsMoving2 As Boolean
 
     ' Setpoint Position array
-    Private SetPoint() As UInt32
+    Private SetPoint(7) As UInt32
 
     ' Text for setpoint buttons
-    Private spButtonText() As String
+    Private spButtonText(7) As String
 
     Friend WithEvents OpenFileDialog As System.Windows.Forms.OpenFileDialog
     Friend WithEvents SaveFileDialog As System.Windows.Forms.SaveFileDialog
@@ -77,7 +90,7 @@ Partial Public Class Focuser
     End Sub
 
     ' Help button button
-    Private Sub Help_Clicked(sender As System.Object, e As System.EventArgs)
+    Private Sub Help_Clicked(sender As System.Object, e As System.EventArgs) Handles MyBase.HelpButtonClicked
         Dim newform As New HelpForm()
         newform.Show()
     End Sub
@@ -521,7 +534,7 @@ Partial Public Class Focuser
     End Sub
  
     ' Handle next button press
-    Private Sub GotoText2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub GotoText2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GotoText2.KeyDown
         ' 13 is the Enter key. Suppressing it keeps the key from reaching the text box before the
         ' button is clicked.
         If e.KeyValue = 13 Then

@@ -71,8 +71,8 @@ Partial Public Class Focuser
                     SerialListBox.Items.Add(s)
                     i += 1
                     Me.NoValidFocusers = False
-                    SelectedSerial.Close()
                 End If
+                SelectedSerial.Close()
             Catch ex As Exception
                 SelectedSerial.Close()
             End Try
@@ -173,19 +173,19 @@ Partial Public Class Focuser
             SetPoint5Btn.Text = spButtonText(4)
         End If
         If SetPoint(5) = 0 Then
-            SetPoint5Btn.Text = "SP6"
+            SetPoint6Btn.Text = "SP6"
         Else
-            SetPoint5Btn.Text = spButtonText(5)
+            SetPoint6Btn.Text = spButtonText(5)
         End If
         If SetPoint(6) = 0 Then
-            SetPoint5Btn.Text = "SP7"
+            SetPoint7Btn.Text = "SP7"
         Else
-            SetPoint5Btn.Text = spButtonText(6)
+            SetPoint7Btn.Text = spButtonText(6)
         End If
         If SetPoint(7) = 0 Then
-            SetPoint5Btn.Text = "SP8"
+            SetPoint8Btn.Text = "SP8"
         Else
-            SetPoint5Btn.Text = spButtonText(7)
+            SetPoint8Btn.Text = spButtonText(7)
         End If
     End Sub
     Private Sub ConnectButtonStatus()
@@ -238,7 +238,7 @@ Partial Public Class Focuser
         Return RxString
     End Function
 
-    Private Sub Focuser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Focuser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         NoValidFocusers = True
         'set up program here
@@ -278,7 +278,7 @@ Partial Public Class Focuser
         BotLimit = CSng(NumericUpDown7.Value) * Scaling2 + 32767
         TopLimit = CSng(NumericUpDown6.Value) * Scaling2 + 32767
     End Sub
-    Private Sub Focuser_Close(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Focuser_Close(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.FormClosed
         If SelectedSerial.IsOpen = True Then
             SelectedSerial.Close()
         End If
