@@ -70,8 +70,11 @@ Public Class StartTests
     Public Sub Close_ClosesThePort()
         Dim window As Focuser = Connected()
         Dim port As IO.Ports.SerialPort = Member(window, "SelectedSerial")
+        Dim openWhenClosed As Boolean = True
+        ' Read as the window closes, before disposing it closes the port anyway.
+        Run(Sub() AddHandler window.FormClosed, Sub() openWhenClosed = port.IsOpen)
         Assert.True(port.IsOpen)
         Close(window)
-        Assert.False(port.IsOpen)
+        Assert.False(openWhenClosed)
     End Sub
 End Class

@@ -93,7 +93,7 @@ Public Module Ui
     ' Answers an open or save file dialog with a path.
     Sub AnswerFile(ByVal path As String)
         Dim dialog As Form = OpenForm("DialogForm")
-        Run(Sub() AllControls(dialog).OfType(Of ComboBox)().First().Text = path)
+        Run(Sub() AllControls(dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path)
         Press(dialog, If(Run(Function() dialog.Text) = "Open", "Open", "Save"))
     End Sub
 
