@@ -37,8 +37,7 @@ Module FocuserController
 
         ' A new delay takes effect from the present position on.
         Sub SetDelay(ByVal newDelay As Integer)
-            Start = Position()
-            Since = Date.Now
+            MoveTo(Target)
             Delay = newDelay
         End Sub
 

@@ -40,7 +40,7 @@ Public Module Ui
     Sub WaitUntil(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Double = 10)
         Dim deadline As Date = Date.Now.AddSeconds(seconds)
         While Not Run(condition)
-            If Date.Now > deadline Then Throw New TimeoutException("still not so after " & seconds & " s: " & New StackTrace(True).ToString())
+            If Date.Now > deadline Then Throw New TimeoutException("still not so after " & seconds & " s")
             Thread.Sleep(100)
         End While
     End Sub
