@@ -65,7 +65,7 @@ Partial Public Class Focuser
     Private Sub LightSliderBar_Scroll(ByVal sender As Object, ByVal e As System.EventArgs)
         ' DAC light value is variable with 0 - 255
         TransmitString(":SB")
-        Dim tmpInt As Integer
+        Dim tmpInt As Integer = sender.Value
         TransmitString(tmpInt.ToString("X2"))
         TransmitString("#")
     End Sub
@@ -124,13 +124,15 @@ Partial Public Class Focuser
                 While Not MyReader.EndOfData
                     Try
                         currentRow = MyReader.ReadFields()
-                        ' Rows fill the presets in file order. Skipped malformed lines do not
-                        ' advance the index.
+                        ' Rows fill the presets in file order. Skipped lines, malformed, short,
+                        ' not a position or past the eighth, do not advance the index.
                         spButtonText(myCount) = currentRow(0)
                         SetPoint(myCount) = CType(currentRow(1), UInteger)
                         myCount += 1
                     Catch ex As FileIO.MalformedLineException
                         MsgBox("Line " & ex.Message & "is not valid and will be skipped.")
+                    Catch ex As Exception When TypeOf ex Is IndexOutOfRangeException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
+                        MsgBox("Line " & String.Join(" ", currentRow) & " is not valid and will be skipped.")
                     End Try
                 End While
             End Using
@@ -295,7 +297,7 @@ Partial Public Class Focuser
         End If
 
         ' Draw the background
-        e.Graphics.FillEllipse(Brushes.Black, 0, 0, PictureBox1.Width - 1, PictureBox1.Width - 1)
+        e.Graphics.FillEllipse(Brushes.Black, 0, 0, PictureBox1.Width - 1, PictureBox1.Height - 1)
 
         ' Draw the hash marks
         For i = 0 To 360 Step 10
@@ -355,6 +357,9 @@ Partial Public Class Focuser
         DrawHere.X = CenterP.X + 16
         DrawHere.Y = CenterP.Y - 6
         e.Graphics.DrawString(CompassAngle.ToString("F1"), NewFont, Brushes.White, DrawHere, stringFormat)
+        MyPen.Dispose()
+        NewFont.Dispose()
+        stringFormat.Dispose()
 
     End Sub
 

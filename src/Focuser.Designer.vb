@@ -173,7 +173,7 @@ Partial Class Focuser
         '
         'OpenFileDialog
         '
-        Me.OpenFileDialog.DefaultExt = "*.txt"
+        Me.OpenFileDialog.DefaultExt = "txt"
         Me.OpenFileDialog.FileName = "OpenFileDialog"
         '
         'TabControl1

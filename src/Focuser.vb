@@ -331,8 +331,7 @@ Partial Public Class Focuser
     Private Sub Goto1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Goto1.Click
         If SelectedSerial.IsOpen = True Then
             Dim NewPosition As Integer
-            NewPosition = Integer.Parse(GotoText1.Text)
-            If NewPosition < 0 Then
+            If Not Integer.TryParse(GotoText1.Text, NewPosition) OrElse NewPosition < 0 Then
                 MessageBox.Show("Value Must be Greater than 0")
                 GotoText1.Text = 0
                 NewPosition = 0
@@ -353,9 +352,8 @@ Partial Public Class Focuser
             Dim BestPosition As Integer
             Dim BestPositionNeg As Integer
 
-            PosDegrees = Single.Parse(GotoText2.Text)
             ' Out-of-range input only resets the text box; only the final branch sends a move.
-            If PosDegrees < 0 Then
+            If Not Single.TryParse(GotoText2.Text, PosDegrees) OrElse PosDegrees < 0 Then
                 MessageBox.Show("Value Must be Greater than 0")
                 GotoText2.Text = 0
                 PosDegrees = 0
@@ -446,7 +444,9 @@ Partial Public Class Focuser
 
             ' The rotator limits are enforced here on each tick: stop, retarget to the limit, then
             ' move. The message shows only once the rotator reports it is not moving.
-            If Position2 < BotLimit Then
+            If Not SelectedSerial.IsOpen Then
+                ' A failed read closed the port, so the zero read is no position.
+            ElseIf Position2 < BotLimit Then
                 TransmitString(":2FQ#")
                 TransmitString(":2SN")
                 Dim NewPosition As Integer

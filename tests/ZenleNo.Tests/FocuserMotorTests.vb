@@ -8,10 +8,12 @@ Public Class FocuserMotorTests
             Type(window, "GotoText1", "300")
             PressEnter(window, "GotoText1")
             WaitUntil(Function() Shown(window, "TextBox1") = "300")
-            Type(window, "GotoText1", "-5")
-            Press(window, "Goto1")
-            Assert.Equal("Value Must be Greater than 0", Answer())
-            WaitUntil(Function() Shown(window, "GotoText1") = "0")
+            For Each text As String In {"-5", "abc"}
+                Type(window, "GotoText1", text)
+                Press(window, "Goto1")
+                Assert.Equal("Value Must be Greater than 0", Answer())
+                WaitUntil(Function() Shown(window, "GotoText1") = "0")
+            Next
             Type(window, "GotoText1", "200")
             Press(window, "Goto1")
             WaitUntil(Function() Shown(window, "TextBox1") = "200")
@@ -93,15 +95,18 @@ Public Class FocuserMotorTests
     End Sub
 
     <Fact>
-    Public Sub LoadSetPoints_CaptionsAndPositionsReachEveryButton()
+    Public Sub LoadSetPoints_CaptionsAndPositionsReachEveryButtonAndBadLinesAreSkipped()
         Dim file As String = IO.Path.GetTempFileName()
-        IO.File.WriteAllLines(file, {"A 10", "B 20", "C 30", "D 40", "E 50", "F 60", "G 70", "H 80"})
+        IO.File.WriteAllLines(file, {"A 10", "B", "C x", "B 20", "C 30", "D 40", "E 50", "F 60", "G 70", "H 80", "I 90"})
         Dim window As Focuser = Connected()
         Try
             ShowTab(window, 1)
             Press(window, "Button16")
             AnswerFile(file)
             Assert.Equal(file, Answer())
+            For Each line As String In {"B", "C x", "I 90"}
+                Assert.Equal("Line " & line & " is not valid and will be skipped.", Answer())
+            Next
             WaitUntil(Function() Shown(window, "SetPoint8Btn") = "H")
             For n As Integer = 1 To 8
                 Assert.Equal(ChrW(64 + n).ToString(), Shown(window, "SetPoint" & n & "Btn"))

@@ -16,10 +16,12 @@ Public Class RotatorTests
             Type(window, "GotoText2", "180")
             Press(window, "Goto2")
             WaitUntil(Function() Shown(window, "TextBox2") = "30967", 15)
-            Type(window, "GotoText2", "-10")
-            Press(window, "Goto2")
-            Assert.Equal("Value Must be Greater than 0", Answer())
-            WaitUntil(Function() Shown(window, "GotoText2") = "0")
+            For Each text As String In {"-10", "abc"}
+                Type(window, "GotoText2", text)
+                Press(window, "Goto2")
+                Assert.Equal("Value Must be Greater than 0", Answer())
+                WaitUntil(Function() Shown(window, "GotoText2") = "0")
+            Next
             Type(window, "GotoText2", "360")
             Press(window, "Goto2")
             WaitUntil(Function() Shown(window, "GotoText2") = "0")
