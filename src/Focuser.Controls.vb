@@ -372,46 +372,46 @@ Partial Public Class Focuser
     End Sub
 
     ' Jog buttons
-    Private Sub BP90_Click(sender As System.Object, e As System.EventArgs) Handles BP90.Click
+    Private Sub BP45_Click(sender As System.Object, e As System.EventArgs) Handles BP45.Click
         ' Jogs are whole counts, so fractional products are rounded by CType, for example a
         ' scaling of 2.5 times 1 gives 2. This one moves 45 degrees' worth, 450 counts at a
         ' scaling of 10.
         JogButton2(CType(45 * Scaling2, Integer))
     End Sub
 
-    Private Sub BP45_Click(sender As System.Object, e As System.EventArgs) Handles BP45.Click
+    Private Sub BP15_Click(sender As System.Object, e As System.EventArgs) Handles BP15.Click
         JogButton2(CType(15 * Scaling2, Integer))
     End Sub
 
-    Private Sub BP15_Click(sender As System.Object, e As System.EventArgs) Handles BP15.Click
+    Private Sub BP10_Click(sender As System.Object, e As System.EventArgs) Handles BP10.Click
         JogButton2(CType(10 * Scaling2, Integer))
     End Sub
 
-    Private Sub BP10_Click(sender As System.Object, e As System.EventArgs) Handles BP10.Click
+    Private Sub BP5_Click(sender As System.Object, e As System.EventArgs) Handles BP5.Click
         JogButton2(CType(5 * Scaling2, Integer))
     End Sub
 
-    Private Sub BP5_Click(sender As System.Object, e As System.EventArgs) Handles BP5.Click
+    Private Sub BP1_Click(sender As System.Object, e As System.EventArgs) Handles BP1.Click
         JogButton2(CType(1 * Scaling2, Integer))
     End Sub
 
-    Private Sub BN90_Click(sender As System.Object, e As System.EventArgs) Handles BN90.Click
+    Private Sub BN45_Click(sender As System.Object, e As System.EventArgs) Handles BN45.Click
         JogButton2(CType(-45 * Scaling2, Integer))
     End Sub
 
-    Private Sub BN45_Click(sender As System.Object, e As System.EventArgs) Handles BN45.Click
+    Private Sub BN15_Click(sender As System.Object, e As System.EventArgs) Handles BN15.Click
         JogButton2(CType(-15 * Scaling2, Integer))
     End Sub
 
-    Private Sub BN15_Click(sender As System.Object, e As System.EventArgs) Handles BN15.Click
+    Private Sub BN10_Click(sender As System.Object, e As System.EventArgs) Handles BN10.Click
         JogButton2(CType(-10 * Scaling2, Integer))
     End Sub
 
-    Private Sub BN10_Click(sender As System.Object, e As System.EventArgs) Handles BN10.Click
+    Private Sub BN5_Click(sender As System.Object, e As System.EventArgs) Handles BN5.Click
         JogButton2(CType(-5 * Scaling2, Integer))
     End Sub
 
-    Private Sub BN5_Click(sender As System.Object, e As System.EventArgs) Handles BN5.Click
+    Private Sub BN1_Click(sender As System.Object, e As System.EventArgs) Handles BN1.Click
         JogButton2(CType(-1 * Scaling2, Integer))
     End Sub
 

@@ -70,19 +70,19 @@ Partial Class Focuser
         Me.Panel9 = New System.Windows.Forms.Panel()
         Me.TableLayoutPanel5 = New System.Windows.Forms.TableLayoutPanel()
         Me.Button2 = New System.Windows.Forms.Button()
+        Me.BN1 = New System.Windows.Forms.Button()
         Me.BN5 = New System.Windows.Forms.Button()
-        Me.BN10 = New System.Windows.Forms.Button()
         Me.Goto2 = New System.Windows.Forms.Button()
+        Me.BN10 = New System.Windows.Forms.Button()
         Me.BN15 = New System.Windows.Forms.Button()
-        Me.BN45 = New System.Windows.Forms.Button()
         Me.GotoText2 = New System.Windows.Forms.TextBox()
-        Me.BN90 = New System.Windows.Forms.Button()
+        Me.BN45 = New System.Windows.Forms.Button()
         Me.TextBox2 = New System.Windows.Forms.TextBox()
+        Me.BP15 = New System.Windows.Forms.Button()
         Me.BP45 = New System.Windows.Forms.Button()
-        Me.BP90 = New System.Windows.Forms.Button()
+        Me.BP1 = New System.Windows.Forms.Button()
         Me.BP5 = New System.Windows.Forms.Button()
         Me.BP10 = New System.Windows.Forms.Button()
-        Me.BP15 = New System.Windows.Forms.Button()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.TabPage2 = New System.Windows.Forms.TabPage()
         Me.TableLayoutPanel2 = New System.Windows.Forms.TableLayoutPanel()
@@ -754,19 +754,19 @@ Partial Class Focuser
         Me.TableLayoutPanel5.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.TableLayoutPanel5.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.TableLayoutPanel5.Controls.Add(Me.Button2, 0, 11)
-        Me.TableLayoutPanel5.Controls.Add(Me.BN5, 0, 10)
-        Me.TableLayoutPanel5.Controls.Add(Me.BN10, 0, 9)
+        Me.TableLayoutPanel5.Controls.Add(Me.BN1, 0, 10)
+        Me.TableLayoutPanel5.Controls.Add(Me.BN5, 0, 9)
         Me.TableLayoutPanel5.Controls.Add(Me.Goto2, 0, 2)
-        Me.TableLayoutPanel5.Controls.Add(Me.BN15, 0, 8)
-        Me.TableLayoutPanel5.Controls.Add(Me.BN45, 0, 7)
+        Me.TableLayoutPanel5.Controls.Add(Me.BN10, 0, 8)
+        Me.TableLayoutPanel5.Controls.Add(Me.BN15, 0, 7)
         Me.TableLayoutPanel5.Controls.Add(Me.GotoText2, 0, 1)
-        Me.TableLayoutPanel5.Controls.Add(Me.BN90, 0, 6)
+        Me.TableLayoutPanel5.Controls.Add(Me.BN45, 0, 6)
         Me.TableLayoutPanel5.Controls.Add(Me.TextBox2, 0, 0)
-        Me.TableLayoutPanel5.Controls.Add(Me.BP45, 1, 7)
-        Me.TableLayoutPanel5.Controls.Add(Me.BP90, 1, 6)
-        Me.TableLayoutPanel5.Controls.Add(Me.BP5, 1, 10)
-        Me.TableLayoutPanel5.Controls.Add(Me.BP10, 1, 9)
-        Me.TableLayoutPanel5.Controls.Add(Me.BP15, 1, 8)
+        Me.TableLayoutPanel5.Controls.Add(Me.BP15, 1, 7)
+        Me.TableLayoutPanel5.Controls.Add(Me.BP45, 1, 6)
+        Me.TableLayoutPanel5.Controls.Add(Me.BP1, 1, 10)
+        Me.TableLayoutPanel5.Controls.Add(Me.BP5, 1, 9)
+        Me.TableLayoutPanel5.Controls.Add(Me.BP10, 1, 8)
         Me.TableLayoutPanel5.Controls.Add(Me.PictureBox1, 0, 3)
         Me.TableLayoutPanel5.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel5.GrowStyle = System.Windows.Forms.TableLayoutPanelGrowStyle.FixedSize
@@ -810,31 +810,31 @@ Partial Class Focuser
         Me.Button2.Text = "NULL"
         Me.Button2.UseVisualStyleBackColor = True
         '
+        'BN1
+        '
+        Me.BN1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.BN1.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.BN1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BN1.Location = New System.Drawing.Point(1, 321)
+        Me.BN1.Margin = New System.Windows.Forms.Padding(1)
+        Me.BN1.Name = "BN1"
+        Me.BN1.Size = New System.Drawing.Size(42, 30)
+        Me.BN1.TabIndex = 72
+        Me.BN1.Text = "-1"
+        Me.BN1.UseVisualStyleBackColor = True
+        '
         'BN5
         '
         Me.BN5.Dock = System.Windows.Forms.DockStyle.Fill
         Me.BN5.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.BN5.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BN5.Location = New System.Drawing.Point(1, 321)
+        Me.BN5.Location = New System.Drawing.Point(1, 289)
         Me.BN5.Margin = New System.Windows.Forms.Padding(1)
         Me.BN5.Name = "BN5"
         Me.BN5.Size = New System.Drawing.Size(42, 30)
-        Me.BN5.TabIndex = 72
-        Me.BN5.Text = "-1"
+        Me.BN5.TabIndex = 71
+        Me.BN5.Text = "-5"
         Me.BN5.UseVisualStyleBackColor = True
-        '
-        'BN10
-        '
-        Me.BN10.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.BN10.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.BN10.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BN10.Location = New System.Drawing.Point(1, 289)
-        Me.BN10.Margin = New System.Windows.Forms.Padding(1)
-        Me.BN10.Name = "BN10"
-        Me.BN10.Size = New System.Drawing.Size(42, 30)
-        Me.BN10.TabIndex = 71
-        Me.BN10.Text = "-5"
-        Me.BN10.UseVisualStyleBackColor = True
         '
         'Goto2
         '
@@ -850,31 +850,31 @@ Partial Class Focuser
         Me.Goto2.Text = "GOTO"
         Me.Goto2.UseVisualStyleBackColor = False
         '
+        'BN10
+        '
+        Me.BN10.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.BN10.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.BN10.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BN10.Location = New System.Drawing.Point(1, 257)
+        Me.BN10.Margin = New System.Windows.Forms.Padding(1)
+        Me.BN10.Name = "BN10"
+        Me.BN10.Size = New System.Drawing.Size(42, 30)
+        Me.BN10.TabIndex = 70
+        Me.BN10.Text = "-10"
+        Me.BN10.UseVisualStyleBackColor = True
+        '
         'BN15
         '
         Me.BN15.Dock = System.Windows.Forms.DockStyle.Fill
         Me.BN15.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.BN15.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BN15.Location = New System.Drawing.Point(1, 257)
+        Me.BN15.Location = New System.Drawing.Point(1, 225)
         Me.BN15.Margin = New System.Windows.Forms.Padding(1)
         Me.BN15.Name = "BN15"
         Me.BN15.Size = New System.Drawing.Size(42, 30)
-        Me.BN15.TabIndex = 70
-        Me.BN15.Text = "-10"
+        Me.BN15.TabIndex = 69
+        Me.BN15.Text = "-15"
         Me.BN15.UseVisualStyleBackColor = True
-        '
-        'BN45
-        '
-        Me.BN45.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.BN45.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.BN45.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BN45.Location = New System.Drawing.Point(1, 225)
-        Me.BN45.Margin = New System.Windows.Forms.Padding(1)
-        Me.BN45.Name = "BN45"
-        Me.BN45.Size = New System.Drawing.Size(42, 30)
-        Me.BN45.TabIndex = 69
-        Me.BN45.Text = "-15"
-        Me.BN45.UseVisualStyleBackColor = True
         '
         'GotoText2
         '
@@ -888,18 +888,18 @@ Partial Class Focuser
         Me.GotoText2.Text = "0"
         Me.GotoText2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'BN90
+        'BN45
         '
-        Me.BN90.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.BN90.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.BN90.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BN90.Location = New System.Drawing.Point(1, 193)
-        Me.BN90.Margin = New System.Windows.Forms.Padding(1)
-        Me.BN90.Name = "BN90"
-        Me.BN90.Size = New System.Drawing.Size(42, 30)
-        Me.BN90.TabIndex = 68
-        Me.BN90.Text = "-45"
-        Me.BN90.UseVisualStyleBackColor = True
+        Me.BN45.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.BN45.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.BN45.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BN45.Location = New System.Drawing.Point(1, 193)
+        Me.BN45.Margin = New System.Windows.Forms.Padding(1)
+        Me.BN45.Name = "BN45"
+        Me.BN45.Size = New System.Drawing.Size(42, 30)
+        Me.BN45.TabIndex = 68
+        Me.BN45.Text = "-45"
+        Me.BN45.UseVisualStyleBackColor = True
         '
         'TextBox2
         '
@@ -917,42 +917,55 @@ Partial Class Focuser
         Me.TextBox2.Text = "NO DATA"
         Me.TextBox2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
+        'BP15
+        '
+        Me.BP15.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.BP15.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BP15.Location = New System.Drawing.Point(45, 225)
+        Me.BP15.Margin = New System.Windows.Forms.Padding(1)
+        Me.BP15.Name = "BP15"
+        Me.BP15.Size = New System.Drawing.Size(42, 30)
+        Me.BP15.TabIndex = 59
+        Me.BP15.Text = "+15"
+        Me.BP15.UseVisualStyleBackColor = True
+        '
         'BP45
         '
         Me.BP45.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.BP45.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.BP45.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BP45.Location = New System.Drawing.Point(45, 225)
+        Me.BP45.Location = New System.Drawing.Point(45, 193)
         Me.BP45.Margin = New System.Windows.Forms.Padding(1)
         Me.BP45.Name = "BP45"
         Me.BP45.Size = New System.Drawing.Size(42, 30)
-        Me.BP45.TabIndex = 59
-        Me.BP45.Text = "+15"
+        Me.BP45.TabIndex = 63
+        Me.BP45.Text = "+45"
         Me.BP45.UseVisualStyleBackColor = True
         '
-        'BP90
+        'BP1
         '
-        Me.BP90.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.BP90.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.BP90.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BP90.Location = New System.Drawing.Point(45, 193)
-        Me.BP90.Margin = New System.Windows.Forms.Padding(1)
-        Me.BP90.Name = "BP90"
-        Me.BP90.Size = New System.Drawing.Size(42, 30)
-        Me.BP90.TabIndex = 63
-        Me.BP90.Text = "+45"
-        Me.BP90.UseVisualStyleBackColor = True
+        Me.BP1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.BP1.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.BP1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BP1.Location = New System.Drawing.Point(45, 321)
+        Me.BP1.Margin = New System.Windows.Forms.Padding(1)
+        Me.BP1.Name = "BP1"
+        Me.BP1.Size = New System.Drawing.Size(42, 30)
+        Me.BP1.TabIndex = 61
+        Me.BP1.Text = "+1"
+        Me.BP1.UseVisualStyleBackColor = True
         '
         'BP5
         '
         Me.BP5.Dock = System.Windows.Forms.DockStyle.Fill
         Me.BP5.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.BP5.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BP5.Location = New System.Drawing.Point(45, 321)
+        Me.BP5.Location = New System.Drawing.Point(45, 289)
         Me.BP5.Margin = New System.Windows.Forms.Padding(1)
         Me.BP5.Name = "BP5"
         Me.BP5.Size = New System.Drawing.Size(42, 30)
-        Me.BP5.TabIndex = 61
-        Me.BP5.Text = "+1"
+        Me.BP5.TabIndex = 60
+        Me.BP5.Text = "+5"
         Me.BP5.UseVisualStyleBackColor = True
         '
         'BP10
@@ -960,26 +973,13 @@ Partial Class Focuser
         Me.BP10.Dock = System.Windows.Forms.DockStyle.Fill
         Me.BP10.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.BP10.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BP10.Location = New System.Drawing.Point(45, 289)
+        Me.BP10.Location = New System.Drawing.Point(45, 257)
         Me.BP10.Margin = New System.Windows.Forms.Padding(1)
         Me.BP10.Name = "BP10"
         Me.BP10.Size = New System.Drawing.Size(42, 30)
-        Me.BP10.TabIndex = 60
-        Me.BP10.Text = "+5"
+        Me.BP10.TabIndex = 64
+        Me.BP10.Text = "+10"
         Me.BP10.UseVisualStyleBackColor = True
-        '
-        'BP15
-        '
-        Me.BP15.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.BP15.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.BP15.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BP15.Location = New System.Drawing.Point(45, 257)
-        Me.BP15.Margin = New System.Windows.Forms.Padding(1)
-        Me.BP15.Name = "BP15"
-        Me.BP15.Size = New System.Drawing.Size(42, 30)
-        Me.BP15.TabIndex = 64
-        Me.BP15.Text = "+10"
-        Me.BP15.UseVisualStyleBackColor = True
         '
         'PictureBox1
         '

@@ -25,19 +25,19 @@ Partial Public Class Focuser
     Friend WithEvents Panel9 As System.Windows.Forms.Panel
     Friend WithEvents TableLayoutPanel5 As System.Windows.Forms.TableLayoutPanel
     Private WithEvents Button2 As System.Windows.Forms.Button
+    Private WithEvents BN1 As System.Windows.Forms.Button
     Private WithEvents BN5 As System.Windows.Forms.Button
-    Private WithEvents BN10 As System.Windows.Forms.Button
     Private WithEvents Goto2 As System.Windows.Forms.Button
+    Private WithEvents BN10 As System.Windows.Forms.Button
     Private WithEvents BN15 As System.Windows.Forms.Button
-    Private WithEvents BN45 As System.Windows.Forms.Button
     Private WithEvents GotoText2 As System.Windows.Forms.TextBox
-    Private WithEvents BN90 As System.Windows.Forms.Button
+    Private WithEvents BN45 As System.Windows.Forms.Button
     Private WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Private WithEvents BP15 As System.Windows.Forms.Button
     Private WithEvents BP45 As System.Windows.Forms.Button
-    Private WithEvents BP90 As System.Windows.Forms.Button
+    Private WithEvents BP1 As System.Windows.Forms.Button
     Private WithEvents BP5 As System.Windows.Forms.Button
     Private WithEvents BP10 As System.Windows.Forms.Button
-    Private WithEvents BP15 As System.Windows.Forms.Button
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
 

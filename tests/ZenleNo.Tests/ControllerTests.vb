@@ -86,7 +86,7 @@ Public Class ControllerTests
         Try
             Type(window, "GotoText1", "5000")
             Press(window, "Goto1")
-            Press(window, "BP90")
+            Press(window, "BP45")
             WaitUntil(Function() Find(Of Button)(window, "StopButton").Enabled)
             Press(window, "StopButton")
             WaitUntil(Function() Not Find(Of Button)(window, "StopButton").Enabled)
@@ -109,7 +109,7 @@ Public Class ControllerTests
             Run(Sub() Find(Of RadioButton)(window, "RadioButton8").Checked = True)
             ShowTab(window, 0)
             Press(window, "button_mp")
-            Press(window, "BP15")
+            Press(window, "BP10")
             ' At 15 PPS, 100 steps take over 6 s; at 250 PPS they take 0.4 s.
             Thread.Sleep(2000)
             Assert.InRange(CInt(Shown(window, "TextBox1")), 1, 99)

@@ -36,9 +36,9 @@ Public Class RotatorTests
     Public Sub JogsAndNull_MoveByDegreesTimesScaleAndResetToZero()
         Dim window As Focuser = Connected(10)
         Try
-            Press(window, "BP90")
+            Press(window, "BP45")
             WaitUntil(Function() Shown(window, "TextBox2") = "33217")
-            Press(window, "BN5")
+            Press(window, "BN1")
             WaitUntil(Function() Shown(window, "TextBox2") = "33207")
             Press(window, "Button2")
             WaitUntil(Function() Shown(window, "TextBox2") = "32767")
