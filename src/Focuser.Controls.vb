@@ -540,9 +540,8 @@ Partial Public Class Focuser
  
     ' Handle next button press
     Private Sub GotoText2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GotoText2.KeyDown
-        ' 13 is the Enter key. Suppressing it keeps the key from reaching the text box before the
-        ' button is clicked.
-        If e.KeyValue = 13 Then
+        ' Suppressing the Enter key keeps it from reaching the text box before the button is clicked.
+        If e.KeyCode = Keys.Enter Then
             ' To prevent ding
             e.SuppressKeyPress = True
             Goto2.PerformClick()
@@ -551,7 +550,7 @@ Partial Public Class Focuser
 
     ' Handle next button press
     Private Sub GotoText1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GotoText1.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyCode = Keys.Enter Then
             ' To prevent ding
             e.SuppressKeyPress = True
             Goto1.PerformClick()

@@ -109,19 +109,19 @@ Partial Public Class Focuser
         'input jog value and updates controller position
         If SelectedSerial.IsOpen = True Then
 
-            Dim Q As Integer
+            Dim NewPosition As Integer
             TransmitString(":GP#")
             SerialRxString = SelectedSerial.ReadTo("#")
             ' The position reply is hex. The target is sent as :SN, four hex digits and #, and
             ' :FG# then starts the move.
-            Q = UInteger.Parse(SerialRxString, System.Globalization.NumberStyles.HexNumber) + JogValue 'convert received hex string to decimal string
+            NewPosition = UInteger.Parse(SerialRxString, System.Globalization.NumberStyles.HexNumber) + JogValue 'convert received hex string to decimal string
             ' Clamping at zero keeps the X4 text at four digits, since a negative Integer formats
             ' as eight.
-            If Q < 0 Then
-                Q = 0
+            If NewPosition < 0 Then
+                NewPosition = 0
             End If
             TransmitString(":SN")
-            TransmitString(Q.ToString("X4"))
+            TransmitString(NewPosition.ToString("X4"))
             TransmitString("#")
             TransmitString(":FG#")
 
@@ -130,16 +130,16 @@ Partial Public Class Focuser
     Private Sub JogButton2(ByVal JogValue As Integer)
         'input jog value and updates controller position
         If SelectedSerial.IsOpen = True Then
-            Dim Q As Integer
+            Dim NewPosition As Integer
             ' The ":2" prefix sends the same commands to the second motor.
             TransmitString(":2GP#")
             SerialRxString = SelectedSerial.ReadTo("#")
-            Q = UInteger.Parse(SerialRxString, System.Globalization.NumberStyles.HexNumber) + JogValue 'convert received hex string to decimal string
-            If Q < 0 Then
-                Q = 0
+            NewPosition = UInteger.Parse(SerialRxString, System.Globalization.NumberStyles.HexNumber) + JogValue 'convert received hex string to decimal string
+            If NewPosition < 0 Then
+                NewPosition = 0
             End If
             TransmitString(":2SN")
-            TransmitString(Q.ToString("X4"))
+            TransmitString(NewPosition.ToString("X4"))
             TransmitString("#")
             TransmitString(":2FG#")
 
@@ -208,8 +208,8 @@ Partial Public Class Focuser
             ' silently.
             SelectedSerial.DiscardInBuffer()
             SelectedSerial.DiscardOutBuffer()
-            SelectedSerial.Write(StringData.ToString)
-            SerialDataBox.AppendText(StringData.ToString & " ")
+            SelectedSerial.Write(StringData)
+            SerialDataBox.AppendText(StringData & " ")
         Catch ex As Exception
 
         End Try
@@ -362,8 +362,8 @@ Partial Public Class Focuser
                 PosDegrees = 0
             Else
                 'convert degrees to whole steps
-                BestPosition = CSng(PosDegrees * Scaling2) + 32767
-                BestPositionNeg = CSng((PosDegrees - 360) * Scaling2) + 32767
+                BestPosition = PosDegrees * Scaling2 + 32767
+                BestPositionNeg = (PosDegrees - 360) * Scaling2 + 32767
 
                 ' NumericUpDown7 holds the negative lower limit. With limits -200 and 200, angles
                 ' below 160 use the positive target and angles above 200 use the negative one.
