@@ -1,5 +1,5 @@
-' J2 find controllers, J3 connect and disconnect, J4 live readouts, J11 stop, J16 speed and
-' stepping, J17 LED colour, J18 terminal.
+' Find controllers, connect and disconnect, live readouts, stop, speed and stepping, LED colour,
+' terminal.
 Public Class ControllerTests
 
     <Fact>
@@ -20,7 +20,8 @@ Public Class ControllerTests
                     Press(window, "RefreshButton")
                     Assert.StartsWith("No Valid Focus Controllers", Answer())
                     Assert.Equal(0, Run(Function() Find(Of ComboBox)(window, "SerialListBox").Items.Count))
-                    Assert.False(Run(Function() Find(Of Button)(window, "connect_button").Enabled))
+                    ' The button changes once the message box has closed.
+                    WaitUntil(Function() Not Find(Of Button)(window, "connect_button").Enabled)
                     Assert.Equal("CONNECT", Shown(window, "connect_button"))
                 Finally
                     IO.File.Move("/dev/hidden0", "/dev/ttyUSB0")

@@ -1,4 +1,4 @@
-' Motor 1, the focuser: J5 GOTO, J6 jogs, J7 NULL, J8 set points, J9 save and J10 load set points.
+' Motor 1, the focuser: GOTO, jogs, NULL, set points, save and load set points.
 Public Class FocuserMotorTests
 
     <Fact>

@@ -1,4 +1,4 @@
-' Motor 2, the rotator: J12 GOTO in degrees, J13 jogs, J14 NULL, J15 limits.
+' Motor 2, the rotator: GOTO in degrees, jogs, NULL, limits.
 Public Class RotatorTests
 
     <Fact>

@@ -1,4 +1,4 @@
-' J1 start, J19 Ghost and Top, J20 help, J21 close.
+' Start, Ghost and Top, help, close.
 Public Class StartTests
 
     <Fact>
